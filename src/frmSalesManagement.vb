@@ -22,6 +22,40 @@ Public Class frmSalesManagement
         frmOrderManagement.Visible = True
     End Sub
 
+    ''' <summary>
+    ''' Opens an order: orderID is its Guid as text and orderText its list text, e.g. "C3, 2026".
+    ''' </summary>
+    Public Sub LoadSettings(ByVal name As String, ByVal location As String, ByVal orderID As String, ByVal orderText As String)
+        txtName.Text = name
+        txtLocation.Text = location
+        txtCampaign.Text = orderText
+        guidOrder = New Guid(orderID)
+
+        ' The notes grid cannot add rows, so an order with no note yet gets its one row here.
+        TblOrderNotesTableAdapter.Fill(DatafileDataSet.tblOrderNotes, guidOrder)
+        If TblOrderNotesBindingSource.Count = 0 Then DatafileDataSet.tblOrderNotes.AddtblOrderNotesRow(Guid.NewGuid, guidOrder, My.Settings.sDefaultNote)
+
+        ' Each saved line goes into the blank item that ControlCheck leaves at the end of the panel.
+        TblOrderDataTableAdapter.Fill(DatafileDataSet.tblOrderData, guidOrder)
+        For Each row As datafileDataSet.tblOrderDataRow In DatafileDataSet.tblOrderData
+            ControlCheck()
+            Dim item As ucProductLineItem = flpLineItems.Controls(flpLineItems.Controls.Count - 1)
+            item.txtProdID.Text = row.clmProductID
+            item.txtDescription.Text = row.clmProductDescription
+            item.txtPrice.Text = row.clmProductCost
+            item.txtPage.Text = row("clmProductPage").ToString
+            item.chkTax.Checked = row("clmTaxable")
+            item.txtQuantity.Text = row("clmQuantity").ToString
+            item.txtTotal.Text = row("clmTotal").ToString
+        Next
+        ControlCheck()
+
+        ' With no saved fee the box stays empty, so UpdateTotals uses the setting.
+        TblOrderTotalTableAdapter.Fill(DatafileDataSet.tblOrderTotal, guidOrder)
+        If TblOrderTotalBindingSource.Count > 0 Then txtOrderProcessingFee.Text = DatafileDataSet.tblOrderTotal(0)("clmOrderProcessingFee").ToString
+        UpdateTotals()
+    End Sub
+
     Private Sub frmProductManagement_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Makes the single note row as tall as the grid so that it fills the box.
         dgNotes.RowTemplate.Height = dgNotes.Height
