@@ -12,9 +12,9 @@ Public Class frmCustManagement
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         ' A new customer gets its key and starts out active; Save writes it.
-        Dim drv As DataRowView = Me.TblCustomerInfoBindingSource.AddNew()
-        drv("clmGUID") = Guid.NewGuid
-        drv("clmCustomerActive") = True
+        Me.TblCustomerInfoBindingSource.EndEdit()
+        Dim row As datafileDataSet.tblCustomerInfoRow = Me.DatafileDataSet.tblCustomerInfo.AddtblCustomerInfoRow(Guid.NewGuid, "", "", "", "", "", "", "", "", "", True, "")
+        Me.TblCustomerInfoBindingSource.Position = Me.TblCustomerInfoBindingSource.Find("clmGUID", row.clmGUID)
         txtName.Focus()
     End Sub
 
