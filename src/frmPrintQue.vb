@@ -140,8 +140,9 @@ Public Class frmPrintQue
 
         Dim yPos As Single = 10
         ' Every vertical position on the card is offset by this value, which is derived from the
-        ' printable area's right edge minus the paper width.
-        Dim topMargin As Single = prntDocument.DefaultPageSettings.PrintableArea.Right - prntDocument.DefaultPageSettings.PaperSize.Width
+        ' printable area's right edge minus the paper width; a printer that reports no printable
+        ' area gives no offset, which would otherwise push the whole card off the page.
+        Dim topMargin As Single = If(prntDocument.DefaultPageSettings.PrintableArea.IsEmpty, 0, prntDocument.DefaultPageSettings.PrintableArea.Right - prntDocument.DefaultPageSettings.PaperSize.Width)
         Dim drawFont As New Font("Courier New", 8)
 
         dgOrders.Rows(iDGIndex).Selected = True
