@@ -24,6 +24,10 @@ Public Class frmBase
         pctRightBar.BringToFront()
         pctBottomBar.BringToFront()
 
+        ' Lays the bars and buttons out again at the form's final size, once any scaling to the
+        ' screen's font has moved them.
+        frmBase_Resize(Me, EventArgs.Empty)
+
     End Sub
 
     ' Button Click Functions

@@ -13,6 +13,8 @@ Public Class frmOrderManagement
     Private Sub frmOrderManagement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Load Data
         Me.TblCustomerInfoTableAdapter.FillActiveCustomers(Me.DatafileDataSet.tblCustomerInfo, True)
+        ' The list follows the first customer shown; Mono leaves it unselected after the fill.
+        lbCustomers.SelectedIndex = Me.TblCustomerInfoBindingSource.Position
         If lbCustomers.SelectedIndex >= 0 Then
             RefreshOrders("", False)
         End If

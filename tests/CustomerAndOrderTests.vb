@@ -31,7 +31,7 @@ Public Class CustomerAndOrderTests
         AddOrder(ann, "1", "2009")
         Dim screen As frmOrderManagement = Forms.frmOrderManagement
         screen.Show()
-        screen.lbCustomers.SelectedValue = ann
+        Assert.That(screen.lbCustomers.SelectedValue, [Is].EqualTo(ann), "the first customer shown is the one orders are added for")
         screen.dlCampaign.Text = "3"
         screen.cmdAddOrder.PerformClick()
         Assert.That(Answering(DialogResult.No, Sub() screen.cmdAddOrder.PerformClick()).Count, [Is].EqualTo(1), "asks before a duplicate campaign")

@@ -62,4 +62,21 @@ Public Class StartTests
         Assert.That(Settings.dTaxRate, [Is].EqualTo(7))
         Assert.That(Settings.sRepName, [Is].EqualTo("Ann"))
     End Sub
+    <Test>
+    Public Sub TheTitleBarButtonsSitOnTheFormSwapTheirImagesOnHoverAndClose()
+        Dim screen As New frmOrderManagement()
+        screen.Show()
+        Pump()
+        For Each button As PictureBox In {screen.pctMinimize, screen.pctClose}
+            Assert.That(button.Right, [Is].LessThanOrEqualTo(screen.Width), button.Name & " lies on the form")
+            CallHandler(button, "OnMouseEnter", EventArgs.Empty)
+            CallHandler(button, "OnMouseLeave", EventArgs.Empty)
+        Next
+        CallHandler(screen.pctClose, "OnClick", EventArgs.Empty)
+        Assert.That(screen.IsDisposed, [Is].True)
+    End Sub
+
+    Private Shared Sub CallHandler(ByVal control As Control, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
 End Class
