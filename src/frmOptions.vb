@@ -30,6 +30,8 @@ Public Class frmOptions
         txtRepPhone.Text = My.Settings.sRepPhone
         chkDisplayOnReciept.Checked = My.Settings.bDisplayRep
         dgNotes.Rows(0).Cells(0).Value = My.Settings.sDefaultNote
+        ' The cell may already be in edit mode (EditOnEnter); its editor then shows the note too.
+        dgNotes.RefreshEdit()
         chkAutoLookup.Checked = My.Settings.bAutoLookupDescriptions
         txtTaxRate.Text = My.Settings.dTaxRate.ToString
         txtOPF.Text = My.Settings.dOrderProcessingFee.ToString

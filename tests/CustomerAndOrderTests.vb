@@ -89,4 +89,26 @@ Public Class CustomerAndOrderTests
         Assert.That(screen.txtYTDTotal.Text, [Is].EqualTo("$15.50"))
         Assert.That(screen.txtYTDSubTotal.Text, [Is].EqualTo("$15.50"))
     End Sub
+    <Test>
+    Public Sub ThePrintQueTakesAnOrderOnceUnlessToldAgainAndEmptiesForGood()
+        Dim ann As Guid = AddCustomer("Ann")
+        AddOrder(ann, "3", Date.Today.Year.ToString)
+        AddOrder(ann, "4", Date.Today.Year.ToString)
+        Dim screen As frmOrderManagement = Forms.frmOrderManagement
+        screen.Show()
+        screen.lvOrders.Items(0).Selected = True
+        screen.cmdAddToPrintQue.PerformClick()
+        Assert.That(Answering(DialogResult.No, Sub() screen.cmdAddToPrintQue.PerformClick()).Single, Does.Contain("already in the que"))
+        screen.lvOrders.Items(1).Selected = True
+        screen.cmdAddToPrintQue.PerformClick()
+
+        Dim queue As frmPrintQue = Forms.frmPrintQue
+        queue.Show()
+        Assert.That(queue.dgOrders.Rows.Count, [Is].EqualTo(2))
+        queue.cmdRemoveSelected.PerformClick()
+        Assert.That(queue.dgOrders.Rows.Count, [Is].EqualTo(1))
+        Answering(DialogResult.Yes, Sub() queue.cmdClearQue.PerformClick())
+        queue.Close()
+        Assert.That(Forms.frmPrintQue.dgOrders.Rows.Count, [Is].EqualTo(0), "stays empty when opened again")
+    End Sub
 End Class

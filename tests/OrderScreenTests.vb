@@ -77,4 +77,21 @@ Public Class OrderScreenTests
         Line(screen, 0).chkTax.Checked = False
         Assert.That({screen.txtTax.Text, screen.txtGrandTotal.Text}, [Is].EqualTo({"($0.40)", "$5.35"}))
     End Sub
+    <Test>
+    Public Sub SaveQueuesTheOrderOnceAndClosesAndClosingAsksWhenSetTo()
+        Settings.bAddToQueOnSave = True
+        Settings.bCloseOnSave = True
+        For Each time As Integer In {1, 2}
+            Dim screen As frmSalesManagement = OpenOrder()
+            screen.cmdSaveOrder.PerformClick()
+            Assert.That(screen.IsDisposed, [Is].True, "Save closes the order")
+        Next
+        Dim queue As New datafileDataSet.tblPrintQueDataTable
+        Assert.That(New datafileDataSetTableAdapters.tblPrintQueTableAdapter().Fill(queue), [Is].EqualTo(1))
+
+        Settings.bPromptOnClose = True
+        Dim asked As frmSalesManagement = OpenOrder()
+        Assert.That(Answering(DialogResult.No, Sub() asked.Close()).Single, Does.Contain("Are you sure you want to close?"))
+        Assert.That(asked.Visible, [Is].True, "No keeps the order open")
+    End Sub
 End Class

@@ -49,6 +49,8 @@ Public Class StartTests
         again.Show()
         Assert.That(again.txtTaxRate.Text, [Is].EqualTo("8.25"))
         Assert.That(again.dgNotes.Rows(0).Cells(0).Value, [Is].EqualTo("Thank you!"))
+        again.cmdSave.PerformClick()
+        Assert.That(Settings.sDefaultNote, [Is].EqualTo("Thank you!"), "saving again without touching the note keeps it")
     End Sub
 
     <Test>

@@ -24,6 +24,10 @@ Public MustInherit Class ProgramTest
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' Default instances made but never shown hold adapters on this test's database.
+        For Each instance In GetType(JaldeNo.My.MyProject.MyForms).GetProperties()
+            instance.SetValue(Forms, Nothing)
+        Next
         Application.DoEvents()
     End Sub
 
