@@ -16,9 +16,9 @@ Partial Public Class clsPaymentProcessing
         ' anything.
         If controls.clsOrderClassItems.Data.Items.Count > 0 Then
 
-            ' When the customer data already holds items, this returns an empty string without
-            ' saving the customer or the order.
-            If controls.clsCustClassItems.Data.Items.Count > 0 Then Return value
+            ' Without customer data there is no customer to save, so the caller gets an error
+            ' string and the order is not saved either.
+            If controls.clsCustClassItems.Data.Items.Count <= 0 Then Return "<Error:  No Customer Data>"
 
             ' The customer is saved before the order so that the customer's CustID is ready for
             ' the new order below.

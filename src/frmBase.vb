@@ -150,6 +150,7 @@ Public Class frmBase
         Dim oFont As Font = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Regular)
         ' The caption starts at x 29, just right of the 22 pixel icon placed at x 3.
         e.Graphics.DrawString(Text, oFont, Brushes.White, 29, 2)
+        oFont.Dispose()
 
     End Sub
 

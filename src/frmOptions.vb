@@ -79,7 +79,7 @@ Public Class frmOptions
         My.Settings.Save()
     End Sub
 
-    Private Sub txtTaxRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTaxRate.TextChanged
+    Private Sub txtTaxRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTaxRate.TextChanged, txtRepName.TextChanged, txtRepPhone.TextChanged
         bOptionsChanged = True
     End Sub
 
@@ -87,7 +87,7 @@ Public Class frmOptions
         bOptionsChanged = True
     End Sub
 
-    Private Sub chkAutoLookup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAutoLookup.CheckedChanged
+    Private Sub chkAutoLookup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAutoLookup.CheckedChanged, chkDisplayOnReciept.CheckedChanged, chkCloseOrderOnSave.CheckedChanged, chkPromptBeforeClose.CheckedChanged, chkAddToPrintQue.CheckedChanged
         bOptionsChanged = True
     End Sub
 

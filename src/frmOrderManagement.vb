@@ -141,14 +141,15 @@ Public Class frmOrderManagement
             Exit Sub
         End Try
 
-        'need to delete all child data
+        'need to delete all child data; the order itself is kept when any of it stays
         Try
-            If Not DeleteOldOrderData(ID) Then MsgBox("All order data could not be deleted.", MsgBoxStyle.Critical, "Error!")
-            If Not DeleteOldOrderNotes(ID) Then MsgBox("All order notes data could not be deleted.", MsgBoxStyle.Critical, "Error!")
-            If Not DeleteOldOrderTotal(ID) Then MsgBox("Order totals data could not be deleted.", MsgBoxStyle.Critical, "Error!")
-            If Not DeleteOrderFromPQ(ID) Then MsgBox("Order could not be deleted from the print que.", MsgBoxStyle.Critical, "Error!")
+            If Not DeleteOldOrderData(ID) Then MsgBox("All order data could not be deleted.", MsgBoxStyle.Critical, "Error!") : Exit Sub
+            If Not DeleteOldOrderNotes(ID) Then MsgBox("All order notes data could not be deleted.", MsgBoxStyle.Critical, "Error!") : Exit Sub
+            If Not DeleteOldOrderTotal(ID) Then MsgBox("Order totals data could not be deleted.", MsgBoxStyle.Critical, "Error!") : Exit Sub
+            If Not DeleteOrderFromPQ(ID) Then MsgBox("Order could not be deleted from the print que.", MsgBoxStyle.Critical, "Error!") : Exit Sub
         Catch ex As Exception
             MsgBox("An error occured trying to delete the selected order: " & ex.Message, MsgBoxStyle.Critical, "Error!")
+            Exit Sub
         End Try
 
         Try
@@ -249,7 +250,7 @@ Public Class frmOrderManagement
 
             frmPrintQue.TblPrintQueTableAdapter.Insert(Guid.NewGuid, g, lbCustomers.Text & " - " & lvOrders.SelectedItems(0).Text, Now, lbCustomers.Text, txtLocation.Text, lvOrders.SelectedItems(0).Text)
         Catch ex As Exception
-
+            MsgBox("Error adding order to que: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 #End Region

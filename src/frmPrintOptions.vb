@@ -23,10 +23,9 @@ Public Class frmPrintOptions
         For Each sPrinter In PrinterSettings.InstalledPrinters
             ' Inserting at 0 lists printers in reverse of installed order.
             Me.dlPrinter.Items.Insert(0, sPrinter)
-            If (frmPrintQue.prntDocument.PrinterSettings.PrinterName = sPrinter) Then
-                Me.dlPrinter.SelectedIndex = Me.dlPrinter.Items.IndexOf(sPrinter)
-            End If
         Next
+        ' The current printer is selected once all are listed, as each insert moves the rest down.
+        Me.dlPrinter.SelectedItem = frmPrintQue.prntDocument.PrinterSettings.PrinterName
 
         If Me.dlPrinter.Items.Count <= 0 Then MsgBox("No installed printers detected!", MsgBoxStyle.Critical, "No printers detected.")
         ' Falls back to the top entry when the current printer wasn't matched. The count check

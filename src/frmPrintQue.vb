@@ -36,6 +36,8 @@ Public Class frmPrintQue
                 TblPrintQueTableAdapter.Fill(Me.DatafileDataSet.tblPrintQue)
                 Return False
             Else
+                ' The full queue is reloaded here too, so the grid does not stay filtered.
+                TblPrintQueTableAdapter.Fill(Me.DatafileDataSet.tblPrintQue)
                 If TblPrintQueBindingSource.Count > 0 Then Return True
             End If
 
@@ -148,7 +150,7 @@ Public Class frmPrintQue
         dgOrders.Rows(iDGIndex).Selected = True
         ' Every field drawn below comes from UcPreviewOrder1, so the preview must show the order
         ' at the binding source's current position. LoadPreview reads dgOrders.CurrentRow.
-        If iDGLastIndex <> iDGRowIndex Then LoadPreview()
+        If iDGLastIndex <> iDGIndex Then LoadPreview()
 
         If frmPrintOptions.dlPaperType.Text.Contains("3x5") = True Then
             'Index card, landscape mode
@@ -185,10 +187,9 @@ Public Class frmPrintQue
             Dim numWraps As Integer
 
             While iDGRowIndex < UcPreviewOrder1.gvItemsPreview.RowCount
-                ' CInt rounds instead of rounding up. For example, a 40-character description
-                ' gives 40 / 32 = 1.25, which becomes 1, and 48 characters gives 1.5, which
-                ' becomes 2.
-                numWraps = CInt(UcPreviewOrder1.gvItemsPreview.Rows(iDGRowIndex).Cells(4).Value.ToString.Length / 32) 'Calculate the number of lineBreaks in the item
+                ' The lines the item takes, its own included: 32 characters a line, rounded up, so
+                ' a 40-character description takes 2 lines and an empty one takes 1.
+                numWraps = CInt(Math.Ceiling(Math.Max(UcPreviewOrder1.gvItemsPreview.Rows(iDGRowIndex).Cells(4).Value.ToString.Length, 1) / 32)) 'Calculate the number of lines of the item
                 ' iDGRowIndex is left pointing at the item that did not fit, so the next page
                 ' starts with it.
                 If (yPos + (numWraps * increment)) > maxYPos Then Exit While 'if the wrapped lines do not fit on this page, continue on the next page
@@ -224,7 +225,7 @@ Public Class frmPrintQue
             yPos = topMargin + 226
 
             'print notes
-            Line = UcPreviewOrder1.dgNotes.Rows(0).Cells(0).Value.ToString
+            Line = If(UcPreviewOrder1.dgNotes.RowCount > 0, UcPreviewOrder1.dgNotes.Rows(0).Cells(0).Value.ToString, "") 'an order never saved has no note
             i = Line.Length
             While i > 32
                 e.Graphics.DrawString(Line.Substring(0, 32), drawFont, Brushes.Black, 5, yPos)
@@ -293,7 +294,7 @@ Public Class frmPrintQue
             Dim numWraps As Integer
 
             While iDGRowIndex < UcPreviewOrder1.gvItemsPreview.RowCount
-                numWraps = CInt(UcPreviewOrder1.gvItemsPreview.Rows(iDGRowIndex).Cells(4).Value.ToString.Length / 32) 'Calculate the number of lineBreaks in the item
+                numWraps = CInt(Math.Ceiling(Math.Max(UcPreviewOrder1.gvItemsPreview.Rows(iDGRowIndex).Cells(4).Value.ToString.Length, 1) / 125)) 'Calculate the number of lines of the item
                 If (yPos + (numWraps * increment)) > maxYPos Then Exit While 'if the wrapped lines do not fit on this page, continue on the next page
                 '---------------------------------------------
                 'print out line items
@@ -325,7 +326,7 @@ Public Class frmPrintQue
             yPos = 960
 
             'print notes
-            Line = UcPreviewOrder1.dgNotes.Rows(0).Cells(0).Value.ToString
+            Line = If(UcPreviewOrder1.dgNotes.RowCount > 0, UcPreviewOrder1.dgNotes.Rows(0).Cells(0).Value.ToString, "") 'an order never saved has no note
             i = Line.Length
             While i > 75
                 e.Graphics.DrawString(Line.Substring(0, 75), drawFont, Brushes.Black, 5, yPos)
@@ -371,6 +372,7 @@ Public Class frmPrintQue
                 iDGRowIndex = 0
             End If
         End If
+        drawFont.Dispose()
     End Sub
     Private Sub dgOrders_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgOrders.SelectionChanged
         LoadPreview()

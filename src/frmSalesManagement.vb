@@ -173,14 +173,17 @@ Public Class frmSalesManagement
     End Sub
 
     Private Sub cmdSaveOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveOrder.Click
-        ' New lines and totals are written only after the old ones are deleted. Queueing and
-        ' closing below run whether or not the save went ahead.
+        ' New lines and totals are written only after the old ones are deleted. When a step
+        ' fails the user is told, and the order is neither queued nor closed, so the edits stay.
         If DeleteOldOrderData(guidOrder) Then
-            WriteOrderData(guidOrder)
+            If Not WriteOrderData(guidOrder) Then Exit Sub
             ' Commits a note still being edited in the grid. Without this, the open cell's text
             ' would not reach the table.
             TblOrderNotesBindingSource.EndEdit()
             TblOrderNotesTableAdapter.Update(DatafileDataSet.tblOrderNotes)
+        Else
+            MsgBox("The order could not be saved, as its old lines could not be removed.", MsgBoxStyle.Critical, "Error")
+            Exit Sub
         End If
         If My.Settings.bAddToQueOnSave Then AddToQue()
         If My.Settings.bCloseOnSave Then Me.Close()
@@ -190,7 +193,7 @@ Public Class frmSalesManagement
         Try
             If Not frmPrintQue.CheckForDuplicate(guidOrder) Then frmPrintQue.TblPrintQueTableAdapter.Insert(Guid.NewGuid, guidOrder, txtName.Text & " - " & txtCampaign.Text, Now, txtName.Text, txtLocation.Text, txtCampaign.Text)
         Catch ex As Exception
-
+            MsgBox("Error adding order to que: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -228,14 +231,16 @@ Public Class frmSalesManagement
     End Function
 
     Private Function WriteOrderData(ByVal owner As Guid) As Boolean
+        WriteOrderData = True
         For Each UserControl As ucProductLineItem In flpLineItems.Controls
             ' The trailing blank item has no product ID and is skipped. A line whose insert fails
-            ' is dropped without notice.
+            ' is reported, and the result is then False.
             If Not UserControl.txtProdID.Text = "" Then
                 Try
                     TblOrderDataTableAdapter.Insert(Guid.NewGuid, owner, UserControl.txtProdID.Text, UserControl.txtDescription.Text, UserControl.txtPrice.Text, UserControl.txtPage.Text, UserControl.chkTax.Checked, UserControl.txtQuantity.Text, UserControl.txtTotal.Text)
                 Catch ex As Exception
-
+                    MsgBox("Error saving line " & UserControl.txtProdID.Text & ": " & ex.Message, MsgBoxStyle.Critical, "Error")
+                    WriteOrderData = False
                 End Try
             End If
         Next

@@ -26,6 +26,7 @@ Public Class frmUpdate
             MsgBox("Error while checking for updates. Please check your internet connection.", MsgBoxStyle.Critical, "Error")
             pbUpdateStatus.Value = 0
             Me.Close()
+            Exit Sub
         End Try
 
         pbUpdateStatus.Value = 30
@@ -34,7 +35,7 @@ Public Class frmUpdate
             Using datafile As New System.IO.StreamReader(Application.StartupPath & "\Updates\update.dat")
                 Try
                     pbUpdateStatus.Value = 50
-                    dVer = Double.Parse(datafile.ReadLine)
+                    dVer = Double.Parse(datafile.ReadLine, Globalization.CultureInfo.InvariantCulture)
                     datafile.Close()
                     If dVer > dMyVersion Then
                         pbUpdateStatus.Value = 70

@@ -71,7 +71,7 @@ Public Class ucProductLineItem
         sTmp = sTmp.Remove(IndexReverse, sTmp.Length - IndexReverse)
 
         If sTmp.Length > 1 Then
-            While Char.IsWhiteSpace(sTmp.Chars(0)) = True And sTmp.Length > 0
+            While sTmp.Length > 0 AndAlso Char.IsWhiteSpace(sTmp.Chars(0)) = True
                 sTmp = sTmp.Remove(0, 1)
             End While
             While sTmp.EndsWith(" ") = True And sTmp.Length > 0
@@ -96,15 +96,14 @@ Public Class ucProductLineItem
             Return ""
         End If
 
-        ' When the marker is missing, -1 + 27 gives 26, which is not above 28.
+        ' When the marker is missing, -1 + 27 gives 26, which is not above 28, and sTmp stays empty.
         Index = sText.IndexOf("<span class=""itm_desc_red"">") + 27
 
-        If Index <= 28 Then Return ""
-        sTmp = sText.Remove(0, Index)
+        If Index > 28 Then sTmp = sText.Remove(0, Index)
         IndexReverse = sTmp.IndexOf("</span>")
 
-        ' No red price span was found, so fall back to the plain item span and cut at the
-        ' struck-through old price.
+        ' No red price span, or an empty one, was found, so fall back to the plain item span and
+        ' cut at the struck-through old price.
         If IndexReverse <= 0 Then
             Index = sText.IndexOf("<span class=""itm_desc"">") + 24
             If Index <= 24 Then Return ""
@@ -116,7 +115,7 @@ Public Class ucProductLineItem
         sTmp = sTmp.Remove(IndexReverse, sTmp.Length - IndexReverse)
 
         If sTmp.Length > 1 Then
-            While Char.IsWhiteSpace(sTmp.Chars(0)) = True And sTmp.Length > 0
+            While sTmp.Length > 0 AndAlso Char.IsWhiteSpace(sTmp.Chars(0)) = True
                 sTmp = sTmp.Remove(0, 1)
             End While
             While sTmp.EndsWith(" ") = True And sTmp.Length > 0
@@ -188,6 +187,7 @@ Public Class ucProductLineItem
 
             'Navigate to blank page to free up any screen busy messages and what not
             wbrowser.Navigate("about:blank")
+            wbrowser.Dispose()
             wbrowser = Nothing
 
             pbProgress.Visible = False

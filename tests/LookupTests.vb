@@ -12,6 +12,8 @@ Public Class LookupTests
         Assert.That({item.GetProdDesc(sale), item.GetProdPrice(sale)}, [Is].EqualTo({"Lavender Body Lotion 200 ml", "$4.00"}))
         Dim none As String = SearchSite.Page("999-999")
         Assert.That({item.GetProdDesc(none), item.GetProdPrice(none)}, [Is].EqualTo({"{none}", ""}))
+        Dim blank As String = "<p><a href=""p"" style=""color:#666666;"">  </a><span class=""itm_desc_red"">  </span></p>"
+        Assert.That({item.GetProdDesc(blank), item.GetProdPrice(blank)}, [Is].EqualTo({"", ""}))
     End Sub
 
     <Test>
@@ -31,13 +33,16 @@ Public Class LookupTests
                                        screen.LoadSettings("Ann", "", order.ToString, "C3, 2026")
                                    End Sub)
         Dim item As ucProductLineItem = CType(screen.flpLineItems.Controls(0), ucProductLineItem)
-        item.txtProdID.Focus()
-        item.txtProdID.Text = "345678"
-        item.txtPage.Focus()
-        Dim until As Date = Now.AddSeconds(10)
-        Do While item.txtDescription.Text = "" AndAlso Now < until
-            Pump(100)
-        Loop
+        Dim shown = Answering(DialogResult.OK, Sub()
+                                                   item.txtProdID.Focus()
+                                                   item.txtProdID.Text = "345678"
+                                                   item.txtPage.Focus()
+                                                   Dim until As Date = Now.AddSeconds(10)
+                                                   Do While item.txtDescription.Text = "" AndAlso Now < until
+                                                       Pump(100)
+                                                   Loop
+                                               End Sub)
+        Assert.That(shown, [Is].Empty)
         Assert.That({item.txtProdID.Text, item.txtDescription.Text, item.txtPrice.Text, item.txtQuantity.Text, item.txtTotal.Text}, [Is].EqualTo({"345-678", "Lavender Body Lotion 200 ml", "$4.00", "1", "$4.00"}))
         Assert.That(item.pbProgress.Visible, [Is].False)
 

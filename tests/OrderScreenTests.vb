@@ -77,6 +77,29 @@ Public Class OrderScreenTests
         Line(screen, 0).chkTax.Checked = False
         Assert.That({screen.txtTax.Text, screen.txtGrandTotal.Text}, [Is].EqualTo({"($0.40)", "$5.35"}))
     End Sub
+    ''' <summary>Makes the database refuse a change to the order lines, as a locked one does.</summary>
+    Private Shared Sub Refuse(ByVal trigger As String)
+        Dim connection As New SqlServerCe.SqlCeConnection(Settings.datafileCS)
+        connection.Open()
+        Call New SqlServerCe.SqlCeCommand("DROP TRIGGER IF EXISTS refuse; CREATE TRIGGER refuse " & trigger & " BEGIN SELECT RAISE(ABORT, 'refused'); END", connection).ExecuteNonQuery()
+        connection.Close()
+    End Sub
+
+    <Test>
+    Public Sub ASaveThatFailsIsReportedAndKeepsTheOrderOpen()
+        Settings.bCloseOnSave = True
+        Call New datafileDataSetTableAdapters.tblOrderDataTableAdapter().Insert(Guid.NewGuid, order, "123-456", "Lipstick", "$10.00", "", True, "1", "$10.00")
+        Dim screen As frmSalesManagement = OpenOrder()
+        Refuse("BEFORE DELETE ON tblOrderData")
+        Assert.That(Answering(DialogResult.OK, Sub() screen.cmdSaveOrder.PerformClick()).Single, Does.Contain("could not be saved"))
+        Assert.That(screen.Visible, [Is].True, "the old lines could not be removed")
+
+        Refuse("BEFORE INSERT ON tblOrderData WHEN NEW.clmProductID = '654-321'")
+        TypeLine(Line(screen, 1), "654321", "Soap", "2", "1")
+        Assert.That(Answering(DialogResult.OK, Sub() screen.cmdSaveOrder.PerformClick()).Single, Does.Contain("654-321"))
+        Assert.That(screen.Visible, [Is].True, "a line could not be written")
+    End Sub
+
     <Test>
     Public Sub SaveQueuesTheOrderOnceAndClosesAndClosingAsksWhenSetTo()
         Settings.bAddToQueOnSave = True

@@ -64,7 +64,8 @@ Public Class PrintTests
     <TestCase("8.5x11 Plain White Paper")>
     Public Sub AQueueOfTwoOrdersPrintsBothWithTheirLinesAndTotals(ByVal paper As String)
         QueueOrder("Ann", "3", {"Lipstick"}, "$10.00")
-        QueueOrder("Bob", "4", {"Soap", "Lotion"}, "$20.00")
+        ' An order queued without being opened on the order screen has no note.
+        QueueOrder("Bob", "4", {"Soap", "Lotion"}, "$20.00", withNote:=False)
         Dim shown As List(Of String) = Nothing
         Dim pages = PrintQueue(paper, DialogResult.No, shown)
         Assert.That(pages, [Is].EqualTo({"Ann C3, 2026 1 $10.00", "Bob C4, 2026 2 $20.00"}))
@@ -82,6 +83,15 @@ Public Class PrintTests
         Assert.That(Forms.frmPrintQue.dgOrders.Rows.Count, [Is].EqualTo(0))
         Dim table As New datafileDataSet.tblPrintQueDataTable
         Assert.That(New datafileDataSetTableAdapters.tblPrintQueTableAdapter().Fill(table), [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub PrintOptionsOffersThePrinterLastPrintedTo()
+        Assert.That(PrinterSettings.InstalledPrinters.Count, [Is].GreaterThan(1), "the README's two printers")
+        Dim first As String = PrinterSettings.InstalledPrinters(0)
+        Forms.frmPrintQue.prntDocument.PrinterSettings.PrinterName = first
+        Forms.frmPrintOptions.Show()
+        Assert.That(Forms.frmPrintOptions.dlPrinter.Text, [Is].EqualTo(first))
     End Sub
 
     <Test>

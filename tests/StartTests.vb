@@ -51,6 +51,12 @@ Public Class StartTests
         Assert.That(again.dgNotes.Rows(0).Cells(0).Value, [Is].EqualTo("Thank you!"))
         again.cmdSave.PerformClick()
         Assert.That(Settings.sDefaultNote, [Is].EqualTo("Thank you!"), "saving again without touching the note keeps it")
+
+        Dim closed As New frmOptions()
+        closed.Show()
+        closed.txtRepName.Text = "Ann"
+        Assert.That(Answering(DialogResult.Yes, Sub() closed.Close()).Single, Does.Contain("Settings have changed"))
+        Assert.That(Settings.sRepName, [Is].EqualTo("Ann"), "closing asks to save an edited name")
     End Sub
 
     <Test>

@@ -95,14 +95,14 @@ Friend Module Data
         Return id
     End Function
 
-    ''' <summary>A saved order with its lines, note and total, put in the print queue.</summary>
-    Friend Function QueueOrder(ByVal name As String, ByVal campaign As String, ByVal descriptions() As String, Optional ByVal total As String = "$10.00") As Guid
+    ''' <summary>A saved order with its lines, note (unless told not) and total, put in the print queue.</summary>
+    Friend Function QueueOrder(ByVal name As String, ByVal campaign As String, ByVal descriptions() As String, Optional ByVal total As String = "$10.00", Optional ByVal withNote As Boolean = True) As Guid
         Dim order As Guid = AddOrder(AddCustomer(name), campaign, "2026", total)
         For Each description As String In descriptions
             Call New datafileDataSetTableAdapters.tblOrderDataTableAdapter().Insert(Guid.NewGuid, order, "123-456", description, "$5.00", "12", True, "2", "$10.00")
         Next
         Dim notes As New datafileDataSet.tblOrderNotesDataTable
-        notes.AddtblOrderNotesRow(Guid.NewGuid, order, "Note for " & name)
+        If withNote Then notes.AddtblOrderNotesRow(Guid.NewGuid, order, "Note for " & name)
         Call New datafileDataSetTableAdapters.tblOrderNotesTableAdapter().Update(notes)
         Call New datafileDataSetTableAdapters.tblPrintQueTableAdapter().Insert(Guid.NewGuid, order, name & " - C" & campaign, Now, name, name & "'s town", "C" & campaign & ", 2026")
         Return order

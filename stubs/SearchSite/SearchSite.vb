@@ -46,7 +46,7 @@ Public Module SearchSite
             Dim description As String = Web.HttpUtility.HtmlEncode(fields(1))
             Dim price As String = If(fields(3) = "",
                 "<span class=""itm_desc_red"">" & fields(2) & "</span>",
-                "<span class=""itm_desc_red""></span><span class=""itm_desc""> " & fields(2) & " <strike>" & fields(3) & "</strike></span>")
+                "<span class=""itm_desc""> " & fields(2) & " <strike>" & fields(3) & "</strike></span>")
             Return "<html><body><h1>Search results</h1><table><tr><td><a href=""product.aspx?id=" & fields(0) & """ style=""color:#666666;"">" & description & "</a></td><td>" & price & "</td></tr></table></body></html>"
         Next
         Return "<html><body><h1>Search results</h1><p>Your search for " & Web.HttpUtility.HtmlEncode(productID) & " did not match any of the products.</p></body></html>"

@@ -4,6 +4,7 @@
 Imports System.Windows.Forms
 
 Public Class WebBrowser
+    Inherits System.ComponentModel.Component
     Private _readyState As WebBrowserReadyState = WebBrowserReadyState.Uninitialized
     Private _documentText As String = ""
 
