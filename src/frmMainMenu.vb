@@ -36,9 +36,9 @@ Public Class frmMainMenu
     End Sub
 
     ''' <summary>
-    ''' Wired to cmdSalesCalc through Handles despite its name; modal and owned by the menu.
+    ''' Modal and owned by the menu.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalesCalc.Click
+    Private Sub cmdSalesCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSalesCalc.Click
         frmSalesCalc.ShowDialog(Me)
     End Sub
 

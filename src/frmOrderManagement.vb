@@ -76,7 +76,7 @@ Public Class frmOrderManagement
 #End Region
 
 #Region "List Box"
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbCustomers.SelectedIndexChanged
+    Private Sub lbCustomers_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbCustomers.SelectedIndexChanged
         RefreshOrders("", False)
     End Sub
 
@@ -113,7 +113,7 @@ Public Class frmOrderManagement
         RefreshOrders("", False)
     End Sub
 
-    Private Sub ListView1_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOrders.ItemActivate
+    Private Sub lvOrders_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOrders.ItemActivate
         frmSalesManagement.Show()
         ' Hides this form instead of closing it, so FormClosing does not show the main menu here.
         frmSalesManagement.LoadSettings(lbCustomers.Text, txtLocation.Text, lvOrders.SelectedItems(0).Name, lvOrders.SelectedItems(0).Text)

@@ -1,7 +1,7 @@
 Imports System.Data.SqlServerCe
 Public Class frmSalesCalc
 
-    Private Sub frmEarningsManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call PopulateYears()
 
 

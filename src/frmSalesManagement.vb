@@ -12,7 +12,7 @@ Public Class frmSalesManagement
 
     End Sub
 
-    Private Sub frmProductManagement_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmSalesManagement_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If My.Settings.bPromptOnClose Then
             Dim iResult As MsgBoxResult
             iResult = MsgBox("Are you sure you want to close? (You can turn this prompt off in the Options menu.)", MsgBoxStyle.YesNo, "Close?")
@@ -56,7 +56,7 @@ Public Class frmSalesManagement
         UpdateTotals()
     End Sub
 
-    Private Sub frmProductManagement_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmSalesManagement_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Makes the single note row as tall as the grid so that it fills the box.
         dgNotes.RowTemplate.Height = dgNotes.Height
     End Sub
