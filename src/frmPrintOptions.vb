@@ -1,4 +1,4 @@
-Imports System.ComponentModel, System.Drawing.Printing
+Imports System.Drawing.Printing
 
 Public Class frmPrintOptions
 
@@ -15,8 +15,6 @@ Public Class frmPrintOptions
 
     Private Sub PopulatePrinters()
         Dim sPrinter As String
-        Dim iCntr As Integer = 0
-        Dim intTrack As Integer = 0
 
         Me.dlPrinter.Items.Clear()
 

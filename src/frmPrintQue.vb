@@ -13,7 +13,6 @@ Public Class frmPrintQue
     Dim iDGIndex As Integer = 0
     Dim iDGLastIndex As Integer = 0
     Dim iDGRowIndex As Integer = 0
-    Dim xPos As Integer = 10
 
     Private Sub frmPrintQue_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing this form always brings the main menu back, whichever way it is closed.
@@ -104,14 +103,14 @@ Public Class frmPrintQue
             ' 1100 is an 8.5 x 11 inch page. Margins of 10 are 0.1 inch. PrintPage repeats the
             ' same "3x5" test, so both checks must stay the same.
             If frmPrintOptions.dlPaperType.Text.Contains("3x5") = True Then
-                prntDocument.DefaultPageSettings.PaperSize = New PaperSize(("Index Card"), 300, 500)
+                prntDocument.DefaultPageSettings.PaperSize = New PaperSize("Index Card", 300, 500)
                 prntDocument.DefaultPageSettings.Margins.Left = 10
                 prntDocument.DefaultPageSettings.Margins.Top = 10
                 prntDocument.DefaultPageSettings.Margins.Right = 10
                 prntDocument.DefaultPageSettings.Margins.Bottom = 10
                 prntDocument.DefaultPageSettings.Landscape = True
             Else
-                prntDocument.DefaultPageSettings.PaperSize = New PaperSize(("P Paper"), 850, 1100)
+                prntDocument.DefaultPageSettings.PaperSize = New PaperSize("P Paper", 850, 1100)
                 prntDocument.DefaultPageSettings.Margins.Left = 10
                 prntDocument.DefaultPageSettings.Margins.Top = 10
                 prntDocument.DefaultPageSettings.Margins.Right = 10
@@ -133,7 +132,6 @@ Public Class frmPrintQue
         End If
     End Sub
     Private Sub prntDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles prntDocument.PrintPage
-        Dim strFormat As New StringFormat
         Const lineHeight As Single = 10
         Const increment As Integer = 10
         'yPos is the vertical position of the next line
@@ -170,7 +168,7 @@ Public Class frmPrintQue
             yPos += lineHeight
 
             yPos += 3
-            e.Graphics.DrawLine(Pens.Black, 5, yPos, CInt(e.PageSettings.PaperSize.Height) - 5, yPos)
+            e.Graphics.DrawLine(Pens.Black, 5, yPos, e.PageSettings.PaperSize.Height - 5, yPos)
             yPos += 3
 
             yPos += 5
@@ -221,7 +219,7 @@ Public Class frmPrintQue
             End While
 
             'Print bottom line and calculations
-            e.Graphics.DrawLine(Pens.Black, 5, topMargin + 223, CInt(e.PageSettings.PaperSize.Height) - 5, topMargin + 223)
+            e.Graphics.DrawLine(Pens.Black, 5, topMargin + 223, e.PageSettings.PaperSize.Height - 5, topMargin + 223)
             yPos = topMargin + 226
 
             'print notes
@@ -278,7 +276,7 @@ Public Class frmPrintQue
             yPos += lineHeight
 
             yPos += 3
-            e.Graphics.DrawLine(Pens.Black, 5, yPos, CInt(e.PageSettings.PaperSize.Width) - 5, yPos)
+            e.Graphics.DrawLine(Pens.Black, 5, yPos, e.PageSettings.PaperSize.Width - 5, yPos)
             yPos += 3
 
             yPos += 5

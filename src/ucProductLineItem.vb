@@ -35,9 +35,6 @@ Public Class ucProductLineItem
     Private MyInUseValue As Boolean
     Public Property InUse() As Boolean
         Get
-            If MyInUseValue = False Then
-                MyInUseValue = False
-            End If
             Return MyInUseValue
         End Get
         Set(ByVal Value As Boolean)
@@ -224,7 +221,7 @@ Public Class ucProductLineItem
         'Check for proper formated item # here
         'We need 6 numbers
         'Stops the lookups each time users stops MSNing
-        If txtProdID.Text.Replace("-", "").ToString.Length <> 6 Then
+        If txtProdID.Text.Replace("-", "").Length <> 6 Then
             Exit Sub
         End If
 
@@ -277,7 +274,7 @@ Public Class ucProductLineItem
     Private Sub UpdateLineItemInDB()
         ' Nothing is saved until the code has 6 characters once dashes are removed. This runs from
         ' Leave, LostFocus and the lookup's completion.
-        If txtProdID.Text.Replace("-", "").ToString.Length <> 6 Then Exit Sub
+        If txtProdID.Text.Replace("-", "").Length <> 6 Then Exit Sub
 
         'Update our record
         Me.TblProductsTableAdapter.FillBy(Me.DatafileDataSet1.tblProducts, txtProdID.Text)
@@ -286,7 +283,7 @@ Public Class ucProductLineItem
             Try
                 Dim oRowView As DataRowView = DirectCast(bsProducts.Item(0), DataRowView)
                 ' Column 0 holds the row's Guid key, so the existing row is updated in place.
-                TblProductsTableAdapter.Update(txtProdID.Text, txtDescription.Text, txtPrice.Text, txtPage.Text, CBool(chkTax.Checked), CType(oRowView.Row.Item(0), Guid))
+                TblProductsTableAdapter.Update(txtProdID.Text, txtDescription.Text, txtPrice.Text, txtPage.Text, chkTax.Checked, CType(oRowView.Row.Item(0), Guid))
             Catch ex As Exception
 
             End Try
@@ -300,7 +297,7 @@ Public Class ucProductLineItem
 
         'If no such record exists, insert it 
         If bsProducts.Count = 0 Then
-            TblProductsTableAdapter.Insert(Guid.NewGuid, txtProdID.Text, txtDescription.Text, txtPrice.Text, txtPage.Text, CBool(chkTax.Checked))
+            TblProductsTableAdapter.Insert(Guid.NewGuid, txtProdID.Text, txtDescription.Text, txtPrice.Text, txtPage.Text, chkTax.Checked)
         End If
     End Sub
 
