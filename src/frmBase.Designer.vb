@@ -33,7 +33,7 @@ Partial Class frmBase
         Me.pctRightBar = New System.Windows.Forms.PictureBox()
         Me.pctBottomBar = New System.Windows.Forms.PictureBox()
         Me.tsHolder = New System.Windows.Forms.ToolStrip()
-        Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
+        Me.ilControlButtons = New System.Windows.Forms.ImageList(Me.components)
         CType(Me.pctboxTitleBar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctClose, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -140,16 +140,16 @@ Partial Class frmBase
         Me.tsHolder.TabIndex = 8
         Me.tsHolder.Text = "ToolStrip1"
         '
-        'ImageList1
+        'ilControlButtons
         '
-        Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "control_button_close_click.jpg")
-        Me.ImageList1.Images.SetKeyName(1, "control_button_close_normal.jpg")
-        Me.ImageList1.Images.SetKeyName(2, "control_button_maximize_click.jpg")
-        Me.ImageList1.Images.SetKeyName(3, "control_button_maximize_normal.jpg")
-        Me.ImageList1.Images.SetKeyName(4, "control_button_minimize_click.jpg")
-        Me.ImageList1.Images.SetKeyName(5, "control_button_minimize_normal.jpg")
+        Me.ilControlButtons.ImageStream = CType(resources.GetObject("ilControlButtons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.ilControlButtons.TransparentColor = System.Drawing.Color.Transparent
+        Me.ilControlButtons.Images.SetKeyName(0, "control_button_close_click.jpg")
+        Me.ilControlButtons.Images.SetKeyName(1, "control_button_close_normal.jpg")
+        Me.ilControlButtons.Images.SetKeyName(2, "control_button_maximize_click.jpg")
+        Me.ilControlButtons.Images.SetKeyName(3, "control_button_maximize_normal.jpg")
+        Me.ilControlButtons.Images.SetKeyName(4, "control_button_minimize_click.jpg")
+        Me.ilControlButtons.Images.SetKeyName(5, "control_button_minimize_normal.jpg")
         '
         'frmBase
         '
@@ -190,5 +190,5 @@ Partial Class frmBase
     Friend WithEvents pctBottomBar As System.Windows.Forms.PictureBox
     Friend WithEvents pctRightBar As System.Windows.Forms.PictureBox
     Friend WithEvents tsHolder As System.Windows.Forms.ToolStrip
-    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ilControlButtons As System.Windows.Forms.ImageList
 End Class

@@ -163,11 +163,11 @@ Public Class frmBase
     Private Sub pctMinimize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctMinimize.MouseEnter
         ' Indices follow the key order set in the designer: even is the click image, odd the
         ' normal one.
-        pctMinimize.Image = ImageList1.Images(4)
+        pctMinimize.Image = ilControlButtons.Images(4)
     End Sub
     ' Mouse Leave
     Private Sub pctMinimize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctMinimize.MouseLeave
-        pctMinimize.Image = ImageList1.Images(5)
+        pctMinimize.Image = ilControlButtons.Images(5)
     End Sub
 
     ' Maximize Button Functions
@@ -177,11 +177,11 @@ Public Class frmBase
     End Sub
     ' Mouse Enter
     Private Sub pctMaximize_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctMaximize.MouseEnter
-        pctMaximize.Image = ImageList1.Images(2)
+        pctMaximize.Image = ilControlButtons.Images(2)
     End Sub
     ' Mouse Leave
     Private Sub pctMaximize_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctMaximize.MouseLeave
-        pctMaximize.Image = ImageList1.Images(3)
+        pctMaximize.Image = ilControlButtons.Images(3)
     End Sub
 
     ' Close Button Functions
@@ -191,14 +191,14 @@ Public Class frmBase
     End Sub
     ' Mouse Enter
     Private Sub pctClose_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctClose.MouseEnter
-        pctClose.Image = ImageList1.Images(0)
+        pctClose.Image = ilControlButtons.Images(0)
     End Sub
     ' Mouse Leave
     Private Sub pctClose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctClose.MouseLeave
         ' Once close has been requested, the button keeps its current image.
         If bExitRequested = True Then Exit Sub
 
-        pctClose.Image = ImageList1.Images(1)
+        pctClose.Image = ilControlButtons.Images(1)
     End Sub
 #End Region
 

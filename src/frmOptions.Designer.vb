@@ -37,7 +37,7 @@ Partial Class frmOptions
         Me.lblRepName = New System.Windows.Forms.Label
         Me.lblRepPhone = New System.Windows.Forms.Label
         Me.txtRepName = New System.Windows.Forms.TextBox
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.gbSaveOptions = New System.Windows.Forms.GroupBox
         Me.chkCloseOrderOnSave = New System.Windows.Forms.CheckBox
         Me.chkPromptBeforeClose = New System.Windows.Forms.CheckBox
         Me.chkAddToPrintQue = New System.Windows.Forms.CheckBox
@@ -46,7 +46,7 @@ Partial Class frmOptions
         Me.gbNotes.SuspendLayout()
         CType(Me.dgNotes, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbMyInfo.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
+        Me.gbSaveOptions.SuspendLayout()
         Me.SuspendLayout()
         '
         'chkAutoLookup
@@ -228,18 +228,18 @@ Partial Class frmOptions
         Me.txtRepName.Size = New System.Drawing.Size(255, 20)
         Me.txtRepName.TabIndex = 16
         '
-        'GroupBox1
+        'gbSaveOptions
         '
-        Me.GroupBox1.BackColor = System.Drawing.Color.Transparent
-        Me.GroupBox1.Controls.Add(Me.chkAddToPrintQue)
-        Me.GroupBox1.Controls.Add(Me.chkPromptBeforeClose)
-        Me.GroupBox1.Controls.Add(Me.chkCloseOrderOnSave)
-        Me.GroupBox1.Location = New System.Drawing.Point(351, 117)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(214, 102)
-        Me.GroupBox1.TabIndex = 26
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Save Options"
+        Me.gbSaveOptions.BackColor = System.Drawing.Color.Transparent
+        Me.gbSaveOptions.Controls.Add(Me.chkAddToPrintQue)
+        Me.gbSaveOptions.Controls.Add(Me.chkPromptBeforeClose)
+        Me.gbSaveOptions.Controls.Add(Me.chkCloseOrderOnSave)
+        Me.gbSaveOptions.Location = New System.Drawing.Point(351, 117)
+        Me.gbSaveOptions.Name = "gbSaveOptions"
+        Me.gbSaveOptions.Size = New System.Drawing.Size(214, 102)
+        Me.gbSaveOptions.TabIndex = 26
+        Me.gbSaveOptions.TabStop = False
+        Me.gbSaveOptions.Text = "Save Options"
         '
         'chkCloseOrderOnSave
         '
@@ -281,7 +281,7 @@ Partial Class frmOptions
         Me.Controls.Add(Me.gbNotes)
         Me.Controls.Add(Me.gbOrders)
         Me.Controls.Add(Me.gbMyInfo)
-        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.gbSaveOptions)
         Me.Controls.Add(Me.gbIntelligentOptions)
         Me.Controls.Add(Me.cmdSave)
         Me.MaximizeBox = False
@@ -291,7 +291,7 @@ Partial Class frmOptions
         Me.Text = "Options"
         Me.Controls.SetChildIndex(Me.cmdSave, 0)
         Me.Controls.SetChildIndex(Me.gbIntelligentOptions, 0)
-        Me.Controls.SetChildIndex(Me.GroupBox1, 0)
+        Me.Controls.SetChildIndex(Me.gbSaveOptions, 0)
         Me.Controls.SetChildIndex(Me.gbMyInfo, 0)
         Me.Controls.SetChildIndex(Me.gbOrders, 0)
         Me.Controls.SetChildIndex(Me.gbNotes, 0)
@@ -303,8 +303,8 @@ Partial Class frmOptions
         CType(Me.dgNotes, System.ComponentModel.ISupportInitialize).EndInit()
         Me.gbMyInfo.ResumeLayout(False)
         Me.gbMyInfo.PerformLayout()
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
+        Me.gbSaveOptions.ResumeLayout(False)
+        Me.gbSaveOptions.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
@@ -325,7 +325,7 @@ Partial Class frmOptions
     Friend WithEvents lblRepName As System.Windows.Forms.Label
     Friend WithEvents lblRepPhone As System.Windows.Forms.Label
     Friend WithEvents txtRepName As System.Windows.Forms.TextBox
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSaveOptions As System.Windows.Forms.GroupBox
     Friend WithEvents chkCloseOrderOnSave As System.Windows.Forms.CheckBox
     Friend WithEvents chkAddToPrintQue As System.Windows.Forms.CheckBox
     Friend WithEvents chkPromptBeforeClose As System.Windows.Forms.CheckBox

@@ -52,7 +52,7 @@ Partial Class frmOrderManagement
         Me.cmdAddToPrintQue = New System.Windows.Forms.Button()
         Me.TblPrintQueBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblPrintQueTableAdapter = New JaldeNo.datafileDataSetTableAdapters.tblPrintQueTableAdapter()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtEmail = New System.Windows.Forms.TextBox()
         CType(Me.TblCustomerInfoBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DatafileDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbCInfo.SuspendLayout()
@@ -150,7 +150,7 @@ Partial Class frmOrderManagement
         'gbCInfo
         '
         Me.gbCInfo.BackColor = System.Drawing.Color.Transparent
-        Me.gbCInfo.Controls.Add(Me.TextBox1)
+        Me.gbCInfo.Controls.Add(Me.txtEmail)
         Me.gbCInfo.Controls.Add(Me.txtLocation)
         Me.gbCInfo.Controls.Add(Me.txtStreet)
         Me.gbCInfo.Controls.Add(Me.txtCity)
@@ -315,14 +315,14 @@ Partial Class frmOrderManagement
         '
         Me.TblPrintQueTableAdapter.ClearBeforeFill = True
         '
-        'TextBox1
+        'txtEmail
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblCustomerInfoBindingSource, "clmCustomerEmail", True))
-        Me.TextBox1.Location = New System.Drawing.Point(15, 123)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(300, 20)
-        Me.TextBox1.TabIndex = 17
+        Me.txtEmail.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblCustomerInfoBindingSource, "clmCustomerEmail", True))
+        Me.txtEmail.Location = New System.Drawing.Point(15, 123)
+        Me.txtEmail.Name = "txtEmail"
+        Me.txtEmail.ReadOnly = True
+        Me.txtEmail.Size = New System.Drawing.Size(300, 20)
+        Me.txtEmail.TabIndex = 17
         '
         'frmOrderManagement
         '
@@ -398,5 +398,5 @@ Partial Class frmOrderManagement
     Friend WithEvents cmdAddToPrintQue As System.Windows.Forms.Button
     Friend WithEvents TblPrintQueBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblPrintQueTableAdapter As JaldeNo.datafileDataSetTableAdapters.tblPrintQueTableAdapter
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
 End Class

@@ -22,8 +22,8 @@ Partial Class frmPrintOptions
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPrintOptions))
         Me.cmdAccept = New System.Windows.Forms.Button
         Me.cmdCancel = New System.Windows.Forms.Button
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.Label2 = New System.Windows.Forms.Label
+        Me.lblPrinter = New System.Windows.Forms.Label
+        Me.lblPaperType = New System.Windows.Forms.Label
         Me.dlPrinter = New System.Windows.Forms.ComboBox
         Me.dlPaperType = New System.Windows.Forms.ComboBox
         Me.prntNames = New System.Drawing.Printing.PrintDocument
@@ -58,27 +58,27 @@ Partial Class frmPrintOptions
         Me.cmdCancel.Text = "Cancel"
         Me.cmdCancel.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lblPrinter
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(52, 45)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(55, 18)
-        Me.Label1.TabIndex = 32
-        Me.Label1.Text = "Printer:"
+        Me.lblPrinter.AutoSize = True
+        Me.lblPrinter.BackColor = System.Drawing.Color.Transparent
+        Me.lblPrinter.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPrinter.Location = New System.Drawing.Point(52, 45)
+        Me.lblPrinter.Name = "lblPrinter"
+        Me.lblPrinter.Size = New System.Drawing.Size(55, 18)
+        Me.lblPrinter.TabIndex = 32
+        Me.lblPrinter.Text = "Printer:"
         '
-        'Label2
+        'lblPaperType
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(23, 72)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(84, 18)
-        Me.Label2.TabIndex = 33
-        Me.Label2.Text = "Paper Size:"
+        Me.lblPaperType.AutoSize = True
+        Me.lblPaperType.BackColor = System.Drawing.Color.Transparent
+        Me.lblPaperType.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPaperType.Location = New System.Drawing.Point(23, 72)
+        Me.lblPaperType.Name = "lblPaperType"
+        Me.lblPaperType.Size = New System.Drawing.Size(84, 18)
+        Me.lblPaperType.TabIndex = 33
+        Me.lblPaperType.Text = "Paper Size:"
         '
         'dlPrinter
         '
@@ -108,8 +108,8 @@ Partial Class frmPrintOptions
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.ClientSize = New System.Drawing.Size(503, 140)
         Me.Controls.Add(Me.dlPaperType)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblPaperType)
+        Me.Controls.Add(Me.lblPrinter)
         Me.Controls.Add(Me.cmdCancel)
         Me.Controls.Add(Me.dlPrinter)
         Me.Controls.Add(Me.cmdAccept)
@@ -122,8 +122,8 @@ Partial Class frmPrintOptions
         Me.Controls.SetChildIndex(Me.cmdAccept, 0)
         Me.Controls.SetChildIndex(Me.dlPrinter, 0)
         Me.Controls.SetChildIndex(Me.cmdCancel, 0)
-        Me.Controls.SetChildIndex(Me.Label1, 0)
-        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.lblPrinter, 0)
+        Me.Controls.SetChildIndex(Me.lblPaperType, 0)
         Me.Controls.SetChildIndex(Me.dlPaperType, 0)
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -131,8 +131,8 @@ Partial Class frmPrintOptions
     End Sub
     Friend WithEvents cmdAccept As System.Windows.Forms.Button
     Friend WithEvents cmdCancel As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblPrinter As System.Windows.Forms.Label
+    Friend WithEvents lblPaperType As System.Windows.Forms.Label
     Friend WithEvents dlPrinter As System.Windows.Forms.ComboBox
     Friend WithEvents dlPaperType As System.Windows.Forms.ComboBox
     Friend WithEvents prntNames As System.Drawing.Printing.PrintDocument

@@ -20,7 +20,7 @@ Partial Class frmSalesCalc
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.dgEarnings = New System.Windows.Forms.DataGridView()
         Me.ClmCampaignDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ClmYearDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ClmSubTotalDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -32,33 +32,33 @@ Partial Class frmSalesCalc
         Me.dlYear = New System.Windows.Forms.ComboBox()
         Me.lblYear = New System.Windows.Forms.Label()
         Me.lblYTDSubTotal = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lblYTDTax = New System.Windows.Forms.Label()
+        Me.lblYTDTotal = New System.Windows.Forms.Label()
         Me.txtYTDSubTotal = New System.Windows.Forms.TextBox()
         Me.txtYTDTax = New System.Windows.Forms.TextBox()
         Me.txtYTDTotal = New System.Windows.Forms.TextBox()
         Me.txtYTDOrderPF = New System.Windows.Forms.TextBox()
         Me.lblYTDOPF = New System.Windows.Forms.Label()
         Me.TblEarningsTableAdapter = New JaldeNo.datafileDataSetTableAdapters.tblEarningsTableAdapter()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgEarnings, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblEarningsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DatafileDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'DataGridView1
+        'dgEarnings
         '
-        Me.DataGridView1.AllowUserToAddRows = False
-        Me.DataGridView1.AllowUserToDeleteRows = False
-        Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ClmCampaignDataGridViewTextBoxColumn, Me.ClmYearDataGridViewTextBoxColumn, Me.ClmSubTotalDataGridViewTextBoxColumn, Me.ClmTaxDataGridViewTextBoxColumn, Me.ClmOrderProcessingFeeDataGridViewTextBoxColumn, Me.ClmTotalDataGridViewTextBoxColumn})
-        Me.DataGridView1.DataSource = Me.TblEarningsBindingSource
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 272)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.Size = New System.Drawing.Size(492, 115)
-        Me.DataGridView1.TabIndex = 9
+        Me.dgEarnings.AllowUserToAddRows = False
+        Me.dgEarnings.AllowUserToDeleteRows = False
+        Me.dgEarnings.AutoGenerateColumns = False
+        Me.dgEarnings.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgEarnings.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ClmCampaignDataGridViewTextBoxColumn, Me.ClmYearDataGridViewTextBoxColumn, Me.ClmSubTotalDataGridViewTextBoxColumn, Me.ClmTaxDataGridViewTextBoxColumn, Me.ClmOrderProcessingFeeDataGridViewTextBoxColumn, Me.ClmTotalDataGridViewTextBoxColumn})
+        Me.dgEarnings.DataSource = Me.TblEarningsBindingSource
+        Me.dgEarnings.Location = New System.Drawing.Point(12, 272)
+        Me.dgEarnings.Name = "dgEarnings"
+        Me.dgEarnings.ReadOnly = True
+        Me.dgEarnings.RowHeadersVisible = False
+        Me.dgEarnings.Size = New System.Drawing.Size(492, 115)
+        Me.dgEarnings.TabIndex = 9
         '
         'ClmCampaignDataGridViewTextBoxColumn
         '
@@ -142,25 +142,25 @@ Partial Class frmSalesCalc
         Me.lblYTDSubTotal.TabIndex = 31
         Me.lblYTDSubTotal.Text = "YTD Sub Total:"
         '
-        'Label1
+        'lblYTDTax
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(93, 106)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(53, 13)
-        Me.Label1.TabIndex = 32
-        Me.Label1.Text = "YTD Tax:"
+        Me.lblYTDTax.AutoSize = True
+        Me.lblYTDTax.BackColor = System.Drawing.Color.Transparent
+        Me.lblYTDTax.Location = New System.Drawing.Point(93, 106)
+        Me.lblYTDTax.Name = "lblYTDTax"
+        Me.lblYTDTax.Size = New System.Drawing.Size(53, 13)
+        Me.lblYTDTax.TabIndex = 32
+        Me.lblYTDTax.Text = "YTD Tax:"
         '
-        'Label2
+        'lblYTDTotal
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(87, 158)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(59, 13)
-        Me.Label2.TabIndex = 33
-        Me.Label2.Text = "YTD Total:"
+        Me.lblYTDTotal.AutoSize = True
+        Me.lblYTDTotal.BackColor = System.Drawing.Color.Transparent
+        Me.lblYTDTotal.Location = New System.Drawing.Point(87, 158)
+        Me.lblYTDTotal.Name = "lblYTDTotal"
+        Me.lblYTDTotal.Size = New System.Drawing.Size(59, 13)
+        Me.lblYTDTotal.TabIndex = 33
+        Me.lblYTDTotal.Text = "YTD Total:"
         '
         'txtYTDSubTotal
         '
@@ -214,14 +214,14 @@ Partial Class frmSalesCalc
         Me.ClientSize = New System.Drawing.Size(322, 195)
         Me.Controls.Add(Me.txtYTDOrderPF)
         Me.Controls.Add(Me.lblYTDOPF)
-        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.dgEarnings)
         Me.Controls.Add(Me.dlYear)
         Me.Controls.Add(Me.lblYear)
         Me.Controls.Add(Me.txtYTDSubTotal)
         Me.Controls.Add(Me.txtYTDTotal)
         Me.Controls.Add(Me.txtYTDTax)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblYTDTotal)
+        Me.Controls.Add(Me.lblYTDTax)
         Me.Controls.Add(Me.lblYTDSubTotal)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -229,32 +229,32 @@ Partial Class frmSalesCalc
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Sales Calculator"
         Me.Controls.SetChildIndex(Me.lblYTDSubTotal, 0)
-        Me.Controls.SetChildIndex(Me.Label1, 0)
-        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.lblYTDTax, 0)
+        Me.Controls.SetChildIndex(Me.lblYTDTotal, 0)
         Me.Controls.SetChildIndex(Me.txtYTDTax, 0)
         Me.Controls.SetChildIndex(Me.txtYTDTotal, 0)
         Me.Controls.SetChildIndex(Me.txtYTDSubTotal, 0)
         Me.Controls.SetChildIndex(Me.lblYear, 0)
         Me.Controls.SetChildIndex(Me.dlYear, 0)
-        Me.Controls.SetChildIndex(Me.DataGridView1, 0)
+        Me.Controls.SetChildIndex(Me.dgEarnings, 0)
         Me.Controls.SetChildIndex(Me.lblYTDOPF, 0)
         Me.Controls.SetChildIndex(Me.txtYTDOrderPF, 0)
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgEarnings, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblEarningsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DatafileDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgEarnings As System.Windows.Forms.DataGridView
     Friend WithEvents TblEarningsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DatafileDataSet As JaldeNo.datafileDataSet
     Friend WithEvents TblEarningsTableAdapter As JaldeNo.datafileDataSetTableAdapters.tblEarningsTableAdapter
     Friend WithEvents dlYear As System.Windows.Forms.ComboBox
     Friend WithEvents lblYear As System.Windows.Forms.Label
     Friend WithEvents lblYTDSubTotal As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblYTDTax As System.Windows.Forms.Label
+    Friend WithEvents lblYTDTotal As System.Windows.Forms.Label
     Friend WithEvents txtYTDSubTotal As System.Windows.Forms.TextBox
     Friend WithEvents txtYTDTax As System.Windows.Forms.TextBox
     Friend WithEvents txtYTDTotal As System.Windows.Forms.TextBox

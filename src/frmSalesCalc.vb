@@ -33,7 +33,7 @@ Public Class frmSalesCalc
         Dim YTDTotal As Double = 0
 
         ' AllowUserToAddRows is False, so there is no blank new row and every row holds data.
-        For Each row As DataGridViewRow In DataGridView1.Rows
+        For Each row As DataGridViewRow In dgEarnings.Rows
             ' Cell indexes follow the designer column order: 2 subtotal, 3 tax, 4 fee, 5 total.
             YTDSubTotal += Double.Parse(row.Cells(2).Value.ToString.Replace("$", ""))
             YTDTax += Double.Parse(row.Cells(3).Value.ToString.Replace("$", ""))

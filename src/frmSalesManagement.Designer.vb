@@ -48,12 +48,12 @@ Partial Class frmSalesManagement
         Me.TblOrderNotesTableAdapter = New JaldeNo.datafileDataSetTableAdapters.tblOrderNotesTableAdapter
         Me.TblOrderTotalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TblOrderTotalTableAdapter = New JaldeNo.datafileDataSetTableAdapters.tblOrderTotalTableAdapter
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.Label2 = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.Label4 = New System.Windows.Forms.Label
-        Me.Label5 = New System.Windows.Forms.Label
-        Me.Label6 = New System.Windows.Forms.Label
+        Me.lblPg = New System.Windows.Forms.Label
+        Me.lblProdID = New System.Windows.Forms.Label
+        Me.lblDescription = New System.Windows.Forms.Label
+        Me.lblPrice = New System.Windows.Forms.Label
+        Me.lblLineTotal = New System.Windows.Forms.Label
+        Me.lblQty = New System.Windows.Forms.Label
         Me.gbTotal.SuspendLayout()
         Me.gbNotes.SuspendLayout()
         CType(Me.dgNotes, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -305,76 +305,76 @@ Partial Class frmSalesManagement
         '
         Me.TblOrderTotalTableAdapter.ClearBeforeFill = True
         '
-        'Label1
+        'lblPg
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(31, 97)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(20, 13)
-        Me.Label1.TabIndex = 29
-        Me.Label1.Text = "Pg"
+        Me.lblPg.AutoSize = True
+        Me.lblPg.BackColor = System.Drawing.Color.Transparent
+        Me.lblPg.Location = New System.Drawing.Point(31, 97)
+        Me.lblPg.Name = "lblPg"
+        Me.lblPg.Size = New System.Drawing.Size(20, 13)
+        Me.lblPg.TabIndex = 29
+        Me.lblPg.Text = "Pg"
         '
-        'Label2
+        'lblProdID
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.Location = New System.Drawing.Point(67, 97)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(43, 13)
-        Me.Label2.TabIndex = 30
-        Me.Label2.Text = "Prod ID"
+        Me.lblProdID.AutoSize = True
+        Me.lblProdID.BackColor = System.Drawing.Color.Transparent
+        Me.lblProdID.Location = New System.Drawing.Point(67, 97)
+        Me.lblProdID.Name = "lblProdID"
+        Me.lblProdID.Size = New System.Drawing.Size(43, 13)
+        Me.lblProdID.TabIndex = 30
+        Me.lblProdID.Text = "Prod ID"
         '
-        'Label3
+        'lblDescription
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Location = New System.Drawing.Point(230, 97)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(60, 13)
-        Me.Label3.TabIndex = 31
-        Me.Label3.Text = "Description"
+        Me.lblDescription.AutoSize = True
+        Me.lblDescription.BackColor = System.Drawing.Color.Transparent
+        Me.lblDescription.Location = New System.Drawing.Point(230, 97)
+        Me.lblDescription.Name = "lblDescription"
+        Me.lblDescription.Size = New System.Drawing.Size(60, 13)
+        Me.lblDescription.TabIndex = 31
+        Me.lblDescription.Text = "Description"
         '
-        'Label4
+        'lblPrice
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Location = New System.Drawing.Point(427, 97)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(31, 13)
-        Me.Label4.TabIndex = 32
-        Me.Label4.Text = "Price"
+        Me.lblPrice.AutoSize = True
+        Me.lblPrice.BackColor = System.Drawing.Color.Transparent
+        Me.lblPrice.Location = New System.Drawing.Point(427, 97)
+        Me.lblPrice.Name = "lblPrice"
+        Me.lblPrice.Size = New System.Drawing.Size(31, 13)
+        Me.lblPrice.TabIndex = 32
+        Me.lblPrice.Text = "Price"
         '
-        'Label5
+        'lblLineTotal
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.BackColor = System.Drawing.Color.Transparent
-        Me.Label5.Location = New System.Drawing.Point(559, 97)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(31, 13)
-        Me.Label5.TabIndex = 33
-        Me.Label5.Text = "Total"
+        Me.lblLineTotal.AutoSize = True
+        Me.lblLineTotal.BackColor = System.Drawing.Color.Transparent
+        Me.lblLineTotal.Location = New System.Drawing.Point(559, 97)
+        Me.lblLineTotal.Name = "lblLineTotal"
+        Me.lblLineTotal.Size = New System.Drawing.Size(31, 13)
+        Me.lblLineTotal.TabIndex = 33
+        Me.lblLineTotal.Text = "Total"
         '
-        'Label6
+        'lblQty
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Location = New System.Drawing.Point(501, 97)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(23, 13)
-        Me.Label6.TabIndex = 34
-        Me.Label6.Text = "Qty"
+        Me.lblQty.AutoSize = True
+        Me.lblQty.BackColor = System.Drawing.Color.Transparent
+        Me.lblQty.Location = New System.Drawing.Point(501, 97)
+        Me.lblQty.Name = "lblQty"
+        Me.lblQty.Size = New System.Drawing.Size(23, 13)
+        Me.lblQty.TabIndex = 34
+        Me.lblQty.Text = "Qty"
         '
         'frmSalesManagement
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.ClientSize = New System.Drawing.Size(738, 622)
-        Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblQty)
+        Me.Controls.Add(Me.lblLineTotal)
+        Me.Controls.Add(Me.lblPrice)
+        Me.Controls.Add(Me.lblDescription)
+        Me.Controls.Add(Me.lblProdID)
+        Me.Controls.Add(Me.lblPg)
         Me.Controls.Add(Me.gbNotes)
         Me.Controls.Add(Me.lblCampaign)
         Me.Controls.Add(Me.txtCampaign)
@@ -399,12 +399,12 @@ Partial Class frmSalesManagement
         Me.Controls.SetChildIndex(Me.txtCampaign, 0)
         Me.Controls.SetChildIndex(Me.lblCampaign, 0)
         Me.Controls.SetChildIndex(Me.gbNotes, 0)
-        Me.Controls.SetChildIndex(Me.Label1, 0)
-        Me.Controls.SetChildIndex(Me.Label2, 0)
-        Me.Controls.SetChildIndex(Me.Label3, 0)
-        Me.Controls.SetChildIndex(Me.Label4, 0)
-        Me.Controls.SetChildIndex(Me.Label5, 0)
-        Me.Controls.SetChildIndex(Me.Label6, 0)
+        Me.Controls.SetChildIndex(Me.lblPg, 0)
+        Me.Controls.SetChildIndex(Me.lblProdID, 0)
+        Me.Controls.SetChildIndex(Me.lblDescription, 0)
+        Me.Controls.SetChildIndex(Me.lblPrice, 0)
+        Me.Controls.SetChildIndex(Me.lblLineTotal, 0)
+        Me.Controls.SetChildIndex(Me.lblQty, 0)
         Me.gbTotal.ResumeLayout(False)
         Me.gbTotal.PerformLayout()
         Me.gbNotes.ResumeLayout(False)
@@ -444,10 +444,10 @@ Partial Class frmSalesManagement
     Friend WithEvents ClmNoteDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TblOrderTotalBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblOrderTotalTableAdapter As JaldeNo.datafileDataSetTableAdapters.tblOrderTotalTableAdapter
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblPg As System.Windows.Forms.Label
+    Friend WithEvents lblProdID As System.Windows.Forms.Label
+    Friend WithEvents lblDescription As System.Windows.Forms.Label
+    Friend WithEvents lblPrice As System.Windows.Forms.Label
+    Friend WithEvents lblLineTotal As System.Windows.Forms.Label
+    Friend WithEvents lblQty As System.Windows.Forms.Label
 End Class

@@ -85,7 +85,7 @@ Public Class CustomerAndOrderTests
         Dim screen As New frmSalesCalc()
         screen.Show()
         screen.dlYear.Text = "2010"
-        Assert.That(screen.DataGridView1.Rows.Count, [Is].EqualTo(2))
+        Assert.That(screen.dgEarnings.Rows.Count, [Is].EqualTo(2))
         Assert.That(screen.txtYTDTotal.Text, [Is].EqualTo("$15.50"))
         Assert.That(screen.txtYTDSubTotal.Text, [Is].EqualTo("$15.50"))
     End Sub
